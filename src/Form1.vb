@@ -24,10 +24,10 @@ Public Class Form1
     End Sub
 
     Private Sub Button1_Click() Handles Button1.Click
-        Dim c As New Random
+        Dim Caso As New Random
         Randomize()
         ' Next(Count) gives 0 to Count-1, always a valid image index.
-        NumeroBandiera = c.Next(ImageList1.Images.Count)
+        NumeroBandiera = Caso.Next(ImageList1.Images.Count)
         PictureBox1.Image = ImageList1.Images(NumeroBandiera)
         Label1.Text = "Che bandiera " & vbCrLf & " è questa?"
 
